@@ -19,6 +19,14 @@ Public Class HoehenKurveTests
         Assert.Equal(23.2F, hk.GetHoehe_m(30), 3)
     End Sub
 
+    'Ein einzelner Probebaum ergibt keine Regressionslinie: FALSE, Koeffizienten bleiben 0
+    <Fact>
+    Public Sub IndividuelleHK_EinBaumErgibtFalse()
+        Dim hk As New HoehenKurve()
+        Assert.False(hk.SetIndividuelleHK({18.0F}, {22}))
+        Assert.Equal(0.0F, hk.GetHoehe_m(30))
+    End Sub
+
     'Aufgabe 2: Einhängepunkt der Einheitshöhenkurve aus Probebäumen
     <Fact>
     Public Sub EinhaengepunktEHK_ZweiBaeume()
