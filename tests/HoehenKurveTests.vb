@@ -67,12 +67,12 @@ Public Class HoehenKurveTests
         Dim hg_m As Single
         Assert.Equal(-1.0F, hk.GetHoehe_m(30))
         hk.SetEinheitsHoehenkurve(1, 6, 25)
-        Assert.Equal(-1.0F, hk.GetHoehe_m(30), 3)
+        Assert.Equal(-1.0F, hk.GetHoehe_m(30))
         hk.SetEinheitsHoehenkurve(1, 30, 1)
-        Assert.Equal(-1.0F, hk.GetHoehe_m(30), 3)
+        Assert.Equal(-1.0F, hk.GetHoehe_m(30))
         hk.SetEinheitsHoehenkurve(1, 30, 25)
         hk.EinhaengepunktEHK(1, {20.0F, 25.0F}, {20, 40}, dg_cm, hg_m)
-        Assert.Equal(-1.0F, hk.GetHoehe_m(30), 3)
+        Assert.Equal(-1.0F, hk.GetHoehe_m(30))
     End Sub
 
     'Aufgabe 4: Höhenstufe eines Bestandes
