@@ -15,17 +15,13 @@ Module Beispiel
             Return
         End If
         Console.WriteLine("Individuelle Höhenkurve:")
-        For Each d_cm As Single In {15, 25, 35, 45}
-            Console.WriteLine("  BHD {0} cm: {1:0.0} m", d_cm, hk.GetHoehe_m(d_cm))
-        Next
+        HoehenAusgeben(hk)
 
         'Einhängepunkt und Einheitshöhenkurve der Bestandesart
         hk.EinhaengepunktEHK(ba, hoehen_m, bhd_cm, dg_cm, hg_m)
         hk.SetEinheitsHoehenkurve(ba, dg_cm, hg_m)
         Console.WriteLine("Einheitshöhenkurve Bestandesart {0}, dg {1:0.00} cm, hg {2:0.0} m:", ba, dg_cm, hg_m)
-        For Each d_cm As Single In {15, 25, 35, 45}
-            Console.WriteLine("  BHD {0} cm: {1:0.0} m", d_cm, hk.GetHoehe_m(d_cm))
-        Next
+        HoehenAusgeben(hk)
 
         'Höhenstufe des Bestandes und Tafelhöhe der Stufe
         Dim mittBhd_cm As Single = 30.6F
@@ -33,6 +29,13 @@ Module Beispiel
         Dim stufe As Integer = hk.GetHoehenStufe(ba, mittBhd_cm, mittHoehe_m)
         Console.WriteLine("Höhenstufe bei {0} cm und {1} m: {2}", mittBhd_cm, mittHoehe_m, stufe)
         Console.WriteLine("Tafelhöhe der Stufe {0}: {1:0.0} m", stufe, hk.GetHgESTFormigkeit_m(ba, mittBhd_cm, stufe))
+    End Sub
+
+    'Höhen der zuletzt gesetzten Höhenkurve bei einigen BHD
+    Sub HoehenAusgeben(ByVal hk As IfvaHoehenkurven)
+        For Each d_cm As Single In {15, 25, 35, 45}
+            Console.WriteLine("  BHD {0} cm: {1:0.0} m", d_cm, hk.GetHoehe_m(d_cm))
+        Next
     End Sub
 
 End Module
