@@ -133,9 +133,10 @@ Public Class HoehenKurve
             Next i
 
             ' One usable tree is enough to pass this test, but the slope needs at least two
-            ' different diameters. With a single tree nenner = 1 * x² - x * x is exactly 0, which
-            ' raises DivideByZeroException below, so the call returns False with both coefficients
-            ' still 0. When all trees share one diameter it is 0 apart from rounding noise.
+            ' different diameters. With a single tree nenner = 1 * x² - x * x is exactly 0, and
+            ' when all trees share one diameter it is 0 apart from rounding noise. Both raise
+            ' DivideByZeroException below, so the call returns False with both coefficients
+            ' still 0.
             If (n >= 1) Then
                 'Einfache Regression
                 z = n
@@ -145,8 +146,9 @@ Public Class HoehenKurve
                 ' about -8.93.
                 zaehler = z * S_1dlnh - S_1d * S_lnh
                 nenner = z * S_1dq - S_1d * S_1d
-                ' A Double division by 0 does not throw by itself but gives NaN.
-                If nenner = 0 Then Throw New System.DivideByZeroException()
+                ' A Double division by 0 does not throw by itself but gives NaN, and a nenner of
+                ' rounding noise gives an arbitrary slope, so both count as 0 here.
+                If Math.Abs(nenner) <= z * S_1dq * 0.000000000001 Then Throw New System.DivideByZeroException()
                 ' The slope is negative when height rises with diameter, because a larger d gives
                 ' a smaller 1/d.
                 mIHKfa2 = CType(zaehler / nenner, Single)

@@ -19,12 +19,13 @@ Public Class HoehenKurveTests
         Assert.Equal(23.2F, hk.GetHoehe_m(30), 3)
     End Sub
 
-    'Ein einzelner Probebaum ergibt keine Regressionslinie: FALSE, Koeffizienten bleiben 0
+    'Ein einzelner Probebaum oder lauter gleiche BHD ergeben keine Regressionslinie: FALSE, Koeffizienten bleiben 0
     <Fact>
     Public Sub IndividuelleHK_EinBaumErgibtFalse()
         Dim hk As New HoehenKurve()
         Assert.False(hk.SetIndividuelleHK({18.0F}, {22}))
         Assert.Equal(0.0F, hk.GetHoehe_m(30))
+        Assert.False(New HoehenKurve().SetIndividuelleHK({20.0F, 22.0F, 24.0F}, {11, 11, 11}))
     End Sub
 
     'Aufgabe 2: Einhängepunkt der Einheitshöhenkurve aus Probebäumen
