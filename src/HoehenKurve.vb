@@ -207,6 +207,9 @@ Public Class HoehenKurve
         mEHKhg = 0.0#
 
         Try
+            ' A Single division by 0 gives NaN and does not throw by itself. With no counted tree
+            ' dg_cm keeps its value and hg_m gets the error value 0.
+            If anz = 0 Then Throw New System.DivideByZeroException()
             ' Means are taken over the counted trees only. dg_cm is written before the branch
             ' below, so it is returned for a single usable tree too, where it equals that tree's
             ' diameter.
@@ -396,6 +399,8 @@ Public Class HoehenKurve
                 ' t and m are the deviations at the older and the newer trial height.
                 m = Ho_abw(ba, dg_cm, h2, ds_cm, hs_m)
                 steigung = (m - t) / (h2 - h1)
+                ' A flat secant, as when both trial heights give the deviation 0, has no zero.
+                If steigung = 0 Then Throw New System.DivideByZeroException()
                 ' Zero of the secant: h0 = h2 - m / steigung. Example with ds_cm equal to dg_cm:
                 ' the curve height at ds_cm is then exactly the trial height, so the deviation is
                 ' h - hs_m, a line of slope 1. The first step gives t = -0.5 hs, m = 0.2 hs,
