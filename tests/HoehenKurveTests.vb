@@ -1,7 +1,7 @@
-' Tests der Aufgaben aus ../shared/JOBS.md, jeweils über New HoehenKurve() wie bei einem Aufrufer
+' Tests über New HoehenKurve() wie bei einem Aufrufer
 Public Class HoehenKurveTests
 
-    'Aufgabe 1: individuelle Höhenkurve aus Probebäumen
+    'Individuelle Höhenkurve aus Probebäumen
     <Fact>
     Public Sub IndividuelleHK_ZweiBaeume()
         Dim hk As IfvaHoehenkurven = New HoehenKurve()
@@ -28,7 +28,7 @@ Public Class HoehenKurveTests
         Assert.False(New HoehenKurve().SetIndividuelleHK({20.0F, 22.0F, 24.0F}, {11, 11, 11}))
     End Sub
 
-    'Aufgabe 2: Einhängepunkt der Einheitshöhenkurve aus Probebäumen
+    'Einhängepunkt der Einheitshöhenkurve aus Probebäumen
     <Fact>
     Public Sub EinhaengepunktEHK_ZweiBaeume()
         Dim hk As New HoehenKurve()
@@ -51,7 +51,7 @@ Public Class HoehenKurveTests
         Assert.Equal(24.0F, hg_m, 3)
     End Sub
 
-    'Aufgabe 3: Einheitshöhenkurve einer Baumartengruppe
+    'Einheitshöhenkurve einer Baumartengruppe
     <Fact>
     Public Sub EinheitsHoehenkurve_Gruppe1()
         Dim hk As New HoehenKurve()
@@ -76,7 +76,7 @@ Public Class HoehenKurveTests
         Assert.Equal(-1.0F, hk.GetHoehe_m(30))
     End Sub
 
-    'Aufgabe 4: Höhenstufe eines Bestandes
+    'Höhenstufe eines Bestandes
     <Fact>
     Public Sub HoehenStufe_Gruppe1()
         Dim hk As New HoehenKurve()
@@ -103,7 +103,7 @@ Public Class HoehenKurveTests
         Assert.Equal(3, hk.GetHoehenStufe(1, 95, 36))
     End Sub
 
-    'Aufgabe 5: Höhe aus der Höhenstufentafel
+    'Höhe aus der Höhenstufentafel
     <Fact>
     Public Sub HgESTFormigkeit_Gruppe1()
         Dim hk As New HoehenKurve()
