@@ -276,7 +276,7 @@ Public Class HoehenKurve
     ''' mittBhd_cm is passed ByVal, so the clamping below does not reach the caller.
     ''' </summary>
     Public Function GetHoehenStufe(ByVal baHoehenstufe As Integer, ByVal mittBhd_cm As Single, ByVal mittHoehe_m As Single) As Integer Implements IfvaHoehenkurven.GetHoehenStufe
-        Dim dg28 As Integer
+        Dim stufe As Integer
         Dim x As Integer
         Dim i As Integer
         ' Diameters outside the table range are clamped to 11..90 cm. A stand below 11 cm is
@@ -301,16 +301,16 @@ Public Class HoehenKurve
         ' columns 1 to 3: 20 m gives 4, 22.5 m gives 3, 25 m gives 2 and 30 m gives 1.
         For i = 3 To 1 Step -1
             If mittHoehe_m <= ueberH(baHoehenstufe, x, i) Then
-                dg28 = i + 1
+                stufe = i + 1
                 Exit For
             Else
-                dg28 = i
+                stufe = i
             End If
         Next i
 
-        ' The loop runs at least once and assigns dg28 on every pass, so the result always lies in
+        ' The loop runs at least once and assigns stufe on every pass, so the result always lies in
         ' 1..4.
-        Return dg28
+        Return stufe
 
     End Function
 
