@@ -261,10 +261,7 @@ Public Class HoehenKurve
     ''' </summary>
     Public Function GetHgESTFormigkeit_m(ByVal baHoehenstufe As Integer, ByVal mittBhd_cm As Single, ByVal HoehenStufe As Integer) As Single Implements IfvaHoehenkurven.GetHgESTFormigkeit_m
 
-        Dim dg As Single
-        dg = HDStufe_m(baHoehenstufe, mittBhd_cm, HoehenStufe)
-
-        Return dg
+        Return HDStufe_m(baHoehenstufe, mittBhd_cm, HoehenStufe)
 
     End Function
 
@@ -339,13 +336,11 @@ Public Class HoehenKurve
     ''' Unit-curve height at du_cm rounded to 0.1 m, or -1 when EHK_Hoehe rejects its inputs.
     ''' </summary>
     Private Function HoeheEinheitsHK_m(ByVal ba As Integer, ByVal du_cm As Single, ByVal dg As Single, ByVal hg As Single) As Single
-        Dim h As Single
 
         ' Rounds to one decimal by adding half a unit and truncating with Int, which floors.
         ' Example: 20.16 m gives Int(202.1) * 0.1 = 20.2 m. The error value -1 from EHK_Hoehe
         ' survives the rounding: Int(-10 + 0.5) = -10, so -1.0 comes back.
-        h = CType(Int(EHK_Hoehe(ba, du_cm, dg, hg) * 10.0F + 0.5#) * 0.1, Single)
-        Return h
+        Return CType(Int(EHK_Hoehe(ba, du_cm, dg, hg) * 10.0F + 0.5#) * 0.1, Single)
 
     End Function
 
@@ -354,13 +349,11 @@ Public Class HoehenKurve
     ''' SetIndividuelleHK call.
     ''' </summary>
     Private Function HoeheIndividHK_m(ByVal du_cm As Single) As Single
-        Dim h As Single
 
         ' Same 0.1 m rounding as for the unit curve. Example with mIHKfa1 = 31.25 and mIHKfa2 =
         ' -8.93 at 30 cm: 31.25 * exp(-0.2977) = 23.21 m, returned as 23.2 m. du_cm must be above
         ' 0; it is not checked here.
-        h = CType(Int((mIHKfa1 * Math.Exp(mIHKfa2 / du_cm)) * 10.0# + 0.5#) * 0.1, Single)
-        Return h
+        Return CType(Int((mIHKfa1 * Math.Exp(mIHKfa2 / du_cm)) * 10.0# + 0.5#) * 0.1, Single)
 
     End Function
 
