@@ -80,10 +80,9 @@ Public Class HoehenKurve
     ''' </summary>
     Public Function SetIndividuelleHK(ByVal Hoehe_m() As Single, ByVal BHD_cm() As Integer) As Boolean Implements IfvaHoehenkurven.SetIndividuelleHK
         Dim i As Integer
-        Dim z As Double
         Dim n As Double = 0.0#
-        Dim nf As Double
-        Dim nx As Double
+        Dim x As Double
+        Dim y As Double
         Dim S_1d As Double = 0.0#
         Dim S_lnh As Double = 0.0#
         Dim S_1dq As Double = 0.0#
@@ -119,15 +118,15 @@ Public Class HoehenKurve
                 ' returns negative infinity for 0 and NaN for a negative value, and either would
                 ' carry into every sum.
                 If BHD_cm(i) > 0 Then
-                    nf = 1.0# / BHD_cm(i)
-                    nx = Math.Log(Hoehe_m(i))
+                    x = 1.0# / BHD_cm(i)
+                    y = Math.Log(Hoehe_m(i))
                     ' Running sums of the normal equations with x = 1/d and y = ln h: S(x), S(y),
                     ' S(x²) and S(xy). n is kept as Double so the regression below stays in Double
                     ' arithmetic.
-                    S_1d = S_1d + nf
-                    S_lnh = S_lnh + nx
-                    S_1dq = S_1dq + nf * nf
-                    S_1dlnh = S_1dlnh + nf * nx
+                    S_1d = S_1d + x
+                    S_lnh = S_lnh + y
+                    S_1dq = S_1dq + x * x
+                    S_1dlnh = S_1dlnh + x * y
                     n = n + 1
                 End If
             Next i
@@ -139,16 +138,15 @@ Public Class HoehenKurve
             ' still 0.
             If (n >= 1) Then
                 'Einfache Regression
-                z = n
                 ' Closed-form least-squares slope b = (n S(xy) - S(x) S(y)) / (n S(x²) - S(x)²)
                 ' with x = 1/d and y = ln h. With the two-tree example: zaehler = 2 * 0.230259 -
                 ' 0.075 * 6.21461 = -0.005578, nenner = 2 * 0.003125 - 0.075² = 0.000625, so b =
                 ' about -8.93.
-                zaehler = z * S_1dlnh - S_1d * S_lnh
-                nenner = z * S_1dq - S_1d * S_1d
+                zaehler = n * S_1dlnh - S_1d * S_lnh
+                nenner = n * S_1dq - S_1d * S_1d
                 ' A Double division by 0 does not throw by itself but gives NaN, and a nenner of
                 ' rounding noise gives an arbitrary slope, so both count as 0 here.
-                If Math.Abs(nenner) <= z * S_1dq * 0.000000000001 Then Throw New System.DivideByZeroException()
+                If Math.Abs(nenner) <= n * S_1dq * 0.000000000001 Then Throw New System.DivideByZeroException()
                 ' The slope is negative when height rises with diameter, because a larger d gives
                 ' a smaller 1/d.
                 mIHKfa2 = CType(zaehler / nenner, Single)
@@ -156,7 +154,7 @@ Public Class HoehenKurve
                 ' needs only one exponent per height. The slope used here has already been rounded
                 ' to Single. Example: a = (6.21461 + 8.9257 * 0.075) / 2 = 3.4420 and exp(a) =
                 ' 31.25, the height the curve approaches for very large diameters.
-                mIHKfa1 = CType(Math.Exp((S_lnh - (mIHKfa2 * S_1d)) / z), Single)
+                mIHKfa1 = CType(Math.Exp((S_lnh - (mIHKfa2 * S_1d)) / n), Single)
             End If
         Catch ex As System.DivideByZeroException
             blnNumIsOK = False
