@@ -368,8 +368,8 @@ Public Class HoehenKurve
         Dim h1 As Single
         Dim h2 As Single
         Dim h0 As Single
-        Dim m As Single
-        Dim t As Single
+        Dim abw2 As Single
+        Dim abw1 As Single
         Dim steigung As Single
 
         ' Start values for the secant are 0.5 and 1.2 times the mean height. Both must stay above
@@ -380,23 +380,23 @@ Public Class HoehenKurve
         ' Only DivideByZeroException is handled here. Other exceptions, such as an index error
         ' from a group outside the coefficient array, reach the caller.
         Try
-            ' Each pass draws the secant through (h1, t) and (h2, m), takes its zero h0 as the
+            ' Each pass draws the secant through (h1, abw1) and (h2, abw2), takes its zero h0 as the
             ' next estimate and moves the pair one step on. The loop ends when the curve misses
             ' the mean height at h0 by less than 0.01 m, or when the last step was shorter than
             ' 0.01 m. A trial height of 1 m or less makes Ho_abw return 0, which meets the first
             ' test, so h0 is returned as it stands in that case.
             Do
-                t = Ho_abw(ba, dg_cm, h1, ds_cm, hs_m)
-                ' t and m are the deviations at the older and the newer trial height.
-                m = Ho_abw(ba, dg_cm, h2, ds_cm, hs_m)
-                steigung = (m - t) / (h2 - h1)
+                abw1 = Ho_abw(ba, dg_cm, h1, ds_cm, hs_m)
+                ' abw1 and abw2 are the deviations at the older and the newer trial height.
+                abw2 = Ho_abw(ba, dg_cm, h2, ds_cm, hs_m)
+                steigung = (abw2 - abw1) / (h2 - h1)
                 ' A flat secant, as when both trial heights give the deviation 0, has no zero.
                 If steigung = 0 Then Throw New System.DivideByZeroException()
-                ' Zero of the secant: h0 = h2 - m / steigung. Example with ds_cm equal to dg_cm:
+                ' Zero of the secant: h0 = h2 - abw2 / steigung. Example with ds_cm equal to dg_cm:
                 ' the curve height at ds_cm is then exactly the trial height, so the deviation is
-                ' h - hs_m, a line of slope 1. The first step gives t = -0.5 hs, m = 0.2 hs,
+                ' h - hs_m, a line of slope 1. The first step gives abw1 = -0.5 hs, abw2 = 0.2 hs,
                 ' steigung = 1 and h0 = 1.2 hs - 0.2 hs = hs_m, and the loop stops at once.
-                h0 = h2 - m / steigung
+                h0 = h2 - abw2 / steigung
                 ' h1 takes the newer point and h2 the new estimate, so the oldest point is
                 ' dropped. The stop test on the distance between h2 and h1 measures exactly this
                 ' last step.
